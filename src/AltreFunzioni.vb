@@ -1,0 +1,2 @@
+Public Class AltreFunzioni
+End Class
