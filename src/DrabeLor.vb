@@ -64,10 +64,10 @@ Public Class DrabeLor
             Label5.Text = "▢"
             Calcolatrice.WindowState = FormWindowState.Normal
             If Menu.Visible = False Then
-                PictureBox2.Visible = False
+                PictureBox2.Visible = True
             End If
             If Menu.Visible = True Then
-                PictureBox1.Visible = False
+                PictureBox1.Visible = True
             End If
         End If
 
@@ -330,10 +330,10 @@ Public Class DrabeLor
             Me.WindowState = FormWindowState.Minimized
             ' Button1's text is used as a one-shot flag. The notice shows only while it reads "1",
             ' as loaded from resources, and it is then set to "2", so later hides stay silent.
-            If Button1.Text = "1" Then
+            If Button1.Text.Trim() = "1" Then
                 Dim popup As New PopupNotifier()
                 ' Image.FromFile throws if Notification.png is missing from the startup folder.
-                popup.Image = Image.FromFile(Application.StartupPath & "\Notification.png")
+                popup.Image = Image.FromFile(Application.StartupPath & "/Notification.png")
                 popup.HeaderColor = Color.FromArgb(128, 64, 0)
                 popup.BorderColor = Color.FromArgb(128, 64, 0)
                 popup.BodyColor = Color.FromArgb(255, 128, 0)
