@@ -33,7 +33,7 @@ Partial Class Aggiornamenti
         Me.Label1.AutoSize = True
         Me.Label1.Font = New System.Drawing.Font("Orbitron", 24.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label1.ForeColor = System.Drawing.Color.White
-        Me.Label1.Location = New System.Drawing.Point(88, 40)
+        Me.Label1.Location = New System.Drawing.Point(71, 40)
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(270, 38)
         Me.Label1.TabIndex = 0
@@ -45,7 +45,7 @@ Partial Class Aggiornamenti
         Me.Label2.AutoSize = True
         Me.Label2.Font = New System.Drawing.Font("Orbitron", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label2.ForeColor = System.Drawing.Color.White
-        Me.Label2.Location = New System.Drawing.Point(42, 110)
+        Me.Label2.Location = New System.Drawing.Point(25, 110)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(170, 20)
         Me.Label2.TabIndex = 1
@@ -68,7 +68,7 @@ Partial Class Aggiornamenti
         Me.BunifuThinButton21.IdleFillColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.BunifuThinButton21.IdleForecolor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.BunifuThinButton21.IdleLineColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.BunifuThinButton21.Location = New System.Drawing.Point(42, 160)
+        Me.BunifuThinButton21.Location = New System.Drawing.Point(25, 160)
         Me.BunifuThinButton21.Margin = New System.Windows.Forms.Padding(5)
         Me.BunifuThinButton21.Name = "BunifuThinButton21"
         Me.BunifuThinButton21.Size = New System.Drawing.Size(363, 60)
@@ -80,7 +80,7 @@ Partial Class Aggiornamenti
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.Black
-        Me.ClientSize = New System.Drawing.Size(446, 556)
+        Me.ClientSize = New System.Drawing.Size(413, 485)
         Me.Controls.Add(Me.BunifuThinButton21)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.Label1)

@@ -31,7 +31,7 @@ Partial Class AltreFunzioni
         Me.Label1.AutoSize = True
         Me.Label1.Font = New System.Drawing.Font("Orbitron", 24.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label1.ForeColor = System.Drawing.Color.White
-        Me.Label1.Location = New System.Drawing.Point(96, 40)
+        Me.Label1.Location = New System.Drawing.Point(79, 40)
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(254, 38)
         Me.Label1.TabIndex = 0
@@ -42,7 +42,7 @@ Partial Class AltreFunzioni
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.Black
-        Me.ClientSize = New System.Drawing.Size(446, 556)
+        Me.ClientSize = New System.Drawing.Size(413, 485)
         Me.Controls.Add(Me.Label1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Name = "AltreFunzioni"
