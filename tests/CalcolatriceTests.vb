@@ -1,6 +1,4 @@
 Public Class CalcolatriceTests
-    Private Shared ReadOnly OrangeRed As Color = Color.FromArgb(192, 64, 0)
-
     <Fact>
     Public Sub StartShowsTheCalculatorPageInThePageArea()
         Using program As New RunningProgram()
@@ -9,7 +7,7 @@ Public Class CalcolatriceTests
                            Assert.True(main.Visible)
                            Dim page = Assert.Single(main.Panel3.Controls.OfType(Of Global.DrabeLor.Calcolatrice)())
                            Assert.True(page.Visible)
-                           Assert.Equal(OrangeRed, main.Calc_bt.BackColor)
+                           Assert.Equal(RunningProgram.Highlight, main.Calc_bt.BackColor)
                        End Sub)
         End Using
     End Sub

@@ -3,12 +3,6 @@
 ''' DrabeLor sets, and closes the other pages.
 ''' </summary>
 Public Class PagesTests
-    Private Shared ReadOnly OrangeRed As Color = Color.FromArgb(192, 64, 0)
-
-    Private Shared Function Page(Of T As Form)(host As Control) As T
-        Return host.Controls.OfType(Of T)().SingleOrDefault(Function(open) Not open.IsDisposed)
-    End Function
-
     <Theory>
     <InlineData("Calc_bt")>
     <InlineData("Button4")>
@@ -19,11 +13,11 @@ Public Class PagesTests
             program.Do(Sub() RunningProgram.Click(main.BunifuImageButton1))
             program.Do(Sub() CType(main.Controls.Find(name, True).Single(), Button).PerformClick())
             program.Do(Sub()
-                           Assert.NotNull(Page(Of Global.DrabeLor.Calcolatrice)(main.Panel3))
-                           Assert.Null(Page(Of Global.DrabeLor.AltreFunzioni)(main.Panel3))
-                           Assert.Null(Page(Of Global.DrabeLor.Impostazioni)(main))
+                           Assert.NotNull(RunningProgram.Page(Of Global.DrabeLor.Calcolatrice)(main.Panel3))
+                           Assert.Null(RunningProgram.Page(Of Global.DrabeLor.AltreFunzioni)(main.Panel3))
+                           Assert.Null(RunningProgram.Page(Of Global.DrabeLor.Impostazioni)(main))
                            Assert.True(main.Label5.Enabled)
-                           Assert.Equal(OrangeRed, main.Calc_bt.BackColor)
+                           Assert.Equal(RunningProgram.Highlight, main.Calc_bt.BackColor)
                            Assert.Equal(Color.Transparent, main.AltreFunzioni_bt.BackColor)
                        End Sub)
         End Using
@@ -38,14 +32,14 @@ Public Class PagesTests
             program.Do(Sub() RunningProgram.Click(main.Label3))
             program.Do(Sub() CType(main.Controls.Find(name, True).Single(), Button).PerformClick())
             program.Do(Sub()
-                           Dim shown = Page(Of Global.DrabeLor.AltreFunzioni)(main.Panel3)
+                           Dim shown = RunningProgram.Page(Of Global.DrabeLor.AltreFunzioni)(main.Panel3)
                            Assert.True(shown.Visible)
                            Assert.True(shown.Bounds.Contains(main.Panel3.ClientRectangle))
-                           Assert.Null(Page(Of Global.DrabeLor.Calcolatrice)(main.Panel3))
-                           Assert.Null(Page(Of Global.DrabeLor.Aggiornamenti)(main.Panel3))
+                           Assert.Null(RunningProgram.Page(Of Global.DrabeLor.Calcolatrice)(main.Panel3))
+                           Assert.Null(RunningProgram.Page(Of Global.DrabeLor.Aggiornamenti)(main.Panel3))
                            Assert.Equal(FormWindowState.Maximized, main.WindowState)
                            Assert.False(main.Label5.Enabled)
-                           Assert.Equal(OrangeRed, main.AltreFunzioni_bt.BackColor)
+                           Assert.Equal(RunningProgram.Highlight, main.AltreFunzioni_bt.BackColor)
                            Assert.Equal(Color.Transparent, main.Calc_bt.BackColor)
                        End Sub)
         End Using
@@ -60,9 +54,9 @@ Public Class PagesTests
             program.Do(Sub() main.AltreFunzioni_bt.PerformClick())
             program.Do(Sub() RunningProgram.Click(main.Controls.Find(name, True).Single()))
             program.Do(Sub()
-                           Dim shown = Page(Of Global.DrabeLor.Aggiornamenti)(main.Panel3)
+                           Dim shown = RunningProgram.Page(Of Global.DrabeLor.Aggiornamenti)(main.Panel3)
                            Assert.EndsWith(Global.DrabeLor.My.MyProject.Application.Info.Version.ToString(), shown.Label2.Text)
-                           Assert.Null(Page(Of Global.DrabeLor.AltreFunzioni)(main.Panel3))
+                           Assert.Null(RunningProgram.Page(Of Global.DrabeLor.AltreFunzioni)(main.Panel3))
                            Assert.Equal(FormWindowState.Maximized, main.WindowState)
                            Assert.Equal("⊠", main.Label5.Text)
                            Assert.False(main.Label5.Enabled)
@@ -78,7 +72,7 @@ Public Class PagesTests
             Dim main = program.Main
             program.Do(Sub() RunningProgram.Click(main.BunifuImageButton1))
             program.Do(Sub()
-                           Dim shown = Page(Of Global.DrabeLor.Impostazioni)(main)
+                           Dim shown = RunningProgram.Page(Of Global.DrabeLor.Impostazioni)(main)
                            Assert.Equal(FormWindowState.Maximized, main.WindowState)
                            Assert.Equal(New Rectangle(0, main.Panel4.Bottom, main.ClientSize.Width, main.ClientSize.Height - main.Panel4.Bottom), shown.Bounds)
                            Assert.True(main.Controls.GetChildIndex(shown) < main.Controls.GetChildIndex(main.Menu))
@@ -91,9 +85,9 @@ Public Class PagesTests
         Using program As New RunningProgram()
             Dim main = program.Main
             program.Do(Sub() RunningProgram.Click(main.BunifuImageButton1))
-            program.Do(Sub() RunningProgram.Click(Page(Of Global.DrabeLor.Impostazioni)(main).BunifuThinButton21))
+            program.Do(Sub() RunningProgram.Click(RunningProgram.Page(Of Global.DrabeLor.Impostazioni)(main).BunifuThinButton21))
             program.Do(Sub()
-                           Dim section = Page(Of Global.DrabeLor.WindowsMediaPlayerSettings)(Page(Of Global.DrabeLor.Impostazioni)(main).Panel1)
+                           Dim section = RunningProgram.Page(Of Global.DrabeLor.WindowsMediaPlayerSettings)(RunningProgram.Page(Of Global.DrabeLor.Impostazioni)(main).Panel1)
                            Assert.True(section.Visible)
                            Assert.Equal(Application.StartupPath & "/howto.mp4", section.MediaGuida.URL)
                            Assert.True(IO.File.Exists(section.MediaGuida.URL))

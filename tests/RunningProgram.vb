@@ -9,6 +9,9 @@
 Friend NotInheritable Class RunningProgram
     Implements IDisposable
 
+    ''' <summary>The colour of the menu button of the page that is open.</summary>
+    Public Shared ReadOnly Highlight As Color = Color.FromArgb(192, 64, 0)
+
     Private ReadOnly shown As New ManualResetEventSlim()
     Private ReadOnly ui As Thread
     Public Main As Global.DrabeLor.DrabeLor
@@ -51,6 +54,11 @@ Friend NotInheritable Class RunningProgram
         target.GetType().GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public,
             Nothing, {e.GetType()}, Nothing).Invoke(target, {e})
     End Sub
+
+    ''' <summary>The page of type T that is open in host, or Nothing.</summary>
+    Public Shared Function Page(Of T As Form)(host As Control) As T
+        Return host.Controls.OfType(Of T)().SingleOrDefault(Function(open) Not open.IsDisposed)
+    End Function
 
     Public ReadOnly Property Ended As Boolean
         Get

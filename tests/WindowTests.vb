@@ -1,10 +1,6 @@
 ''' <summary>The window's title bar, its closing to the tray, the tray's handlers and the music player.</summary>
 Public Class WindowTests
 
-    Private Shared Function Page(Of T As Form)(main As Global.DrabeLor.DrabeLor) As T
-        Return main.Panel3.Controls.OfType(Of T)().SingleOrDefault(Function(open) Not open.IsDisposed)
-    End Function
-
     Private Shared Function Notices() As List(Of Form)
         Return Application.OpenForms.Cast(Of Form)().Where(Function(open) open.Text = "Background").ToList()
     End Function
@@ -43,7 +39,7 @@ Public Class WindowTests
             program.Do(Sub()
                            Assert.True(main.Visible)
                            Assert.Single(main.Panel3.Controls.Cast(Of Control)().Where(Function(open) page.IsInstanceOfType(open) AndAlso Not open.IsDisposed))
-                           Assert.Empty(main.Controls.OfType(Of Global.DrabeLor.Impostazioni)().Where(Function(open) Not open.IsDisposed))
+                           Assert.Null(RunningProgram.Page(Of Global.DrabeLor.Impostazioni)(main))
                            Assert.Equal(state, main.WindowState)
                        End Sub)
         End Using
@@ -58,11 +54,11 @@ Public Class WindowTests
             program.Do(Sub() RunningProgram.Raise(main.NotifyIcon1, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0)))
             program.Do(Sub()
                            Assert.True(main.Visible)
-                           Assert.NotNull(Page(Of Global.DrabeLor.Calcolatrice)(main))
-                           Assert.Null(Page(Of Global.DrabeLor.AltreFunzioni)(main))
+                           Assert.NotNull(RunningProgram.Page(Of Global.DrabeLor.Calcolatrice)(main.Panel3))
+                           Assert.Null(RunningProgram.Page(Of Global.DrabeLor.AltreFunzioni)(main.Panel3))
                            Assert.Equal(FormWindowState.Normal, main.WindowState)
                            Assert.True(main.Label5.Enabled)
-                           Assert.Equal(Color.FromArgb(192, 64, 0), main.Calc_bt.BackColor)
+                           Assert.Equal(RunningProgram.Highlight, main.Calc_bt.BackColor)
                        End Sub)
         End Using
     End Sub
@@ -88,7 +84,7 @@ Public Class WindowTests
             program.Do(Sub()
                            Assert.Equal(FormWindowState.Maximized, main.WindowState)
                            Assert.Equal("⊠", main.Label5.Text)
-                           Assert.Equal(FormWindowState.Maximized, Page(Of Global.DrabeLor.Calcolatrice)(main).WindowState)
+                           Assert.Equal(FormWindowState.Maximized, RunningProgram.Page(Of Global.DrabeLor.Calcolatrice)(main.Panel3).WindowState)
                            Assert.True(main.Panel3.Height > 485 AndAlso main.Panel4.Width > 413)
                            Assert.False(main.PictureBox1.Visible OrElse main.PictureBox2.Visible)
                        End Sub)
@@ -96,7 +92,7 @@ Public Class WindowTests
             program.Do(Sub()
                            Assert.Equal(FormWindowState.Normal, main.WindowState)
                            Assert.Equal("▢", main.Label5.Text)
-                           Assert.Equal(FormWindowState.Normal, Page(Of Global.DrabeLor.Calcolatrice)(main).WindowState)
+                           Assert.Equal(FormWindowState.Normal, RunningProgram.Page(Of Global.DrabeLor.Calcolatrice)(main.Panel3).WindowState)
                            Assert.Equal(New Size(614, 526), main.ClientSize)
                            Assert.Equal(collapsed, main.PictureBox2.Visible)
                            Assert.Equal(Not collapsed, main.PictureBox1.Visible)
