@@ -20,10 +20,6 @@ Namespace Bunifu.Framework.UI
         Public Property ActiveForecolor As Color
         Public Property ActiveLineColor As Color
 
-        Public Sub New()
-            SetStyle(ControlStyles.SupportsTransparentBackColor Or ControlStyles.OptimizedDoubleBuffer, True)
-        End Sub
-
         Protected Overrides Sub OnMouseEnter(e As EventArgs)
             hovering = True
             Invalidate()
