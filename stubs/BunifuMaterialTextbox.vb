@@ -62,16 +62,16 @@ Namespace Bunifu.Framework.UI
             End Set
         End Property
 
-        Private Sub ShowHint() Handles box.Leave
+        Private Sub ShowHint() Handles box.LostFocus
+            Invalidate()
             If box.Focused OrElse box.Text <> "" Then Return
             hinting = True
             box.UseSystemPasswordChar = False
             box.ForeColor = HintForeColor
             box.Text = hint
-            Invalidate()
         End Sub
 
-        Private Sub LeaveHint() Handles box.Enter
+        Private Sub LeaveHint() Handles box.GotFocus
             If hinting Then
                 hinting = False
                 box.Text = ""
