@@ -41,7 +41,7 @@ Friend NotInheritable Class RunningProgram
     End Function
 
     Public Sub Settle()
-        Thread.Sleep(400)
+        Thread.Sleep(600)
         Main.Invoke(New Action(AddressOf Application.DoEvents))
     End Sub
 
