@@ -330,7 +330,7 @@ Public Class DrabeLor
             Me.WindowState = FormWindowState.Minimized
             ' Button1's text is used as a one-shot flag. The notice shows only while it reads "1",
             ' as loaded from resources, and it is then set to "2", so later hides stay silent.
-            If Button1.Text.Trim() = "1" Then
+            If Button1.Text = "1" Then
                 Dim popup As New PopupNotifier()
                 ' Image.FromFile throws if Notification.png is missing from the startup folder.
                 popup.Image = Image.FromFile(Application.StartupPath & "/Notification.png")
