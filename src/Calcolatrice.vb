@@ -1,5 +1,5 @@
 Public Class Calcolatrice
-    Dim risultato As Integer = 0
+    Dim risultato As Long = 0
     Dim operazione As String
 
     ''' <summary>
@@ -8,19 +8,25 @@ Public Class Calcolatrice
     ''' </summary>
     Private Sub calcolo()
 
-        If operazione = "+" Then
-            risultato = risultato + Val(Numeri.Text)
-        ElseIf operazione = "-" Then
-            risultato = risultato - Val(Numeri.Text)
-        ElseIf operazione = "*" Then
-            risultato = risultato * Val(Numeri.Text)
-        ElseIf operazione = "/" Then
-            ' Val returns a Double, and storing it in the Integer rounds to the nearest even
-            ' value, so 7 / 2 gives 4 and 5 / 2 gives 2.
-            risultato = risultato / Val(Numeri.Text)
-        Else
-            risultato = Val(Numeri.Text)
-        End If
+        Try
+            If operazione = "+" Then
+                risultato = risultato + Val(Numeri.Text)
+            ElseIf operazione = "-" Then
+                risultato = risultato - Val(Numeri.Text)
+            ElseIf operazione = "*" Then
+                risultato = risultato * Val(Numeri.Text)
+            ElseIf operazione = "/" Then
+                ' Val returns a Double, and storing it in the Long rounds to the nearest even
+                ' value, so 7 / 2 gives 4 and 5 / 2 gives 2.
+                risultato = risultato / Val(Numeri.Text)
+            Else
+                risultato = Val(Numeri.Text)
+            End If
+        Catch ex As OverflowException
+            ' A division by zero, or a result beyond the Long range, has no value to store.
+            MsgBox("Impossibile calcolare il risultato", MsgBoxStyle.Exclamation)
+            risultato = 0
+        End Try
         Numeri.Text = ""
 
     End Sub
