@@ -205,6 +205,7 @@ Public Class DrabeLor
         Calc_bt.BackColor = Color.FromArgb(192, 64, 0)
         Calcolatrice.WindowState = FormWindowState.Normal
         WindowState = FormWindowState.Normal
+        Label5.Text = "▢"
         Aggiornamenti.Close()
         AltreFunzioni.Close()
         Impostazioni.Close()
@@ -231,6 +232,7 @@ Public Class DrabeLor
         Calc_bt.BackColor = Color.FromArgb(192, 64, 0)
         Calcolatrice.WindowState = FormWindowState.Normal
         WindowState = FormWindowState.Normal
+        Label5.Text = "▢"
         Aggiornamenti.Close()
         AltreFunzioni.Close()
         Impostazioni.Close()
@@ -307,9 +309,8 @@ Public Class DrabeLor
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         openMusic.DefaultExt = "*.mp3"
         openMusic.Filter = "Audio file (*.mp3)|*.mp3|Wav file (*.wav)|*.wav|All files (*.*)|*.*|Demo Studio Application Files (*Vai a impostazioni -> Windows Media Player -> guide* per informazioni) (*.ctappf)|*.ctappf"
-        openMusic.ShowDialog()
-        ' An empty FileName means no file has been chosen, and the player is left as it is.
-        If openMusic.FileName = "" Then
+        ' Cancel, or an empty FileName, means no file has been chosen, and the player is left as it is.
+        If openMusic.ShowDialog() <> DialogResult.OK OrElse openMusic.FileName = "" Then
             'Nothing
         Else
             ' Stops current playback before the new URL is assigned.
