@@ -324,7 +324,7 @@ Public Class DrabeLor
     ''' While closeform is False, closing is cancelled and the window is hidden and minimised, so
     ''' the app keeps running from the tray icon.
     ''' </summary>
-    Private Sub DrabeLor_Load(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing, Me.FormClosing
+    Private Sub DrabeLor_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing, Me.FormClosing
         If closeform = False Then
             e.Cancel = True
             Hide()
