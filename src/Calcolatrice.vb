@@ -31,7 +31,7 @@ Public Class Calcolatrice
 
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Uno.Click
+    Private Sub Uno_Click(sender As Object, e As EventArgs) Handles Uno.Click
         Numeri.Text = Numeri.Text & "1"
     End Sub
 
